@@ -1,0 +1,4 @@
+Partial Class customhomepage
+    Inherits System.Windows.Forms.Form
+
+End Class
