@@ -629,5 +629,61 @@ Partial Public Class urllist
 
     End Sub
 
+    ''' <summary>
+    ''' Writes Webpage Files\Homepage.htm whole: the HTML pieces in lbl1 to lbl8 with the values
+    ''' chosen on customhomepage between them, the logo and search box, then a tile for every
+    ''' enabled row whose address holds http://, six to a line. checkurl calls it once for each such
+    ''' row, and every call writes the same page.
+    ''' </summary>
+    Public Sub buttonmaker()
+        Dim page As New System.IO.StreamWriter(Application.StartupPath & "\Webpage Files\Homepage.htm")
+        With customhomepage
+            ' lbl4 ends with the open BODY tag, which the background's attribute or lbl5 and lbl7
+            ' close.
+            page.Write(lbl1.Text & .cbofonts.Text & lbl2.Text & .cbofontsize.Text & lbl3.Text & lbl4.Text)
+            If .optbgcolor.Checked = True Then
+                page.WriteLine(.txtbgcolor.Text & lbl7.Text & lbl8.Text)
+            ElseIf .optbgimage.Checked = True Then
+                ' A web address is used as it is; a file on disk by its copy under Wallpapers.
+                If .txtbackground.Text.Contains("http://") Then
+                    page.WriteLine(lbl5.Text & .txtbackground.Text & lbl6.Text)
+                Else
+                    page.WriteLine(lbl5.Text & .txtfileimage.Text & lbl6.Text)
+                End If
+            End If
+            If .chklogo.Checked = True Then
+                page.WriteLine("<IMG SRC=""logo.png""><BR>")
+            End If
+            Dim search As String = ""
+            If .cbosearchbox.Text <> "No SearchBox" Then
+                search = "<FORM ACTION=""" & .txtsearch.Text & """ METHOD=""GET""><INPUT TYPE=""TEXT"" NAME=""q""><INPUT TYPE=""IMAGE"" SRC=""searchbutton.png""></FORM>"
+            End If
+            If .cbosearchposition.Text = "Above Links" Then
+                page.WriteLine(search)
+            End If
+            Dim tiles As Integer = 0
+            For row As Integer = 1 To 18
+                Dim name As Control = Controls("txt" & row & "b")
+                Dim address As Control = Controls("txt" & row)
+                If name.Enabled = True And address.Text.Contains("http://") Then
+                    page.WriteLine("<A HREF=""" & address.Text & """ " & .txtnew.Text & "><SPAN CLASS=""TILE""><P STYLE=""COLOR:#" & .txtfontcolor.Text & """>" & name.Text & "</P></SPAN></A>")
+                    tiles = tiles + 1
+                    If tiles Mod 6 = 0 Then
+                        page.WriteLine("<BR>")
+                    End If
+                End If
+            Next
+            If .cbosearchposition.Text = "Below Links" Then
+                page.WriteLine(search)
+            End If
+        End With
+        ' Closes the table and the CONTENT layer that lbl6 and lbl8 open.
+        page.WriteLine("</TD></TR></TABLE>")
+        page.WriteLine("</DIV>")
+        page.WriteLine("</BODY>")
+        page.WriteLine("</HTML>")
+        page.Close()
+    End Sub
+
 
 End Class
