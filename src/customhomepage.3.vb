@@ -304,6 +304,10 @@ Partial Public Class customhomepage
         End If
     End Sub
 
+    Private Sub customhomepage_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        loadpage()
+    End Sub
+
     ''' <summary>
     ''' Saving runs first, then the registry update, and only then is the form hidden. Hiding rather
     ''' than closing keeps this instance and its control values for the next time it is shown.
