@@ -187,7 +187,7 @@ Partial Public Class customhomepage
     Public Sub loadpage()
         Try
             'check to see if directory exists
-            If Directory.Exists(Application.StartupPath & "\WebPage Files") Then
+            If Directory.Exists(Application.StartupPath & "\Webpage Files") Then
                 'it does, so we don't have to
                 loadsettings()
                 loadlinks()
@@ -201,10 +201,8 @@ Partial Public Class customhomepage
                 ' already exists.
                 Directory.CreateDirectory(Application.StartupPath & "\Webpage Files\Wallpapers")
                 'extract embedded webpage items
-                embeddeditems.SaveToDisk("icon.png", Application.StartupPath & "\WebPage Files\icon.png")
-                embeddeditems.SaveToDisk("searchbutton.png", Application.StartupPath & "\WebPage Files\searchbutton.png")
-                ' "Webpage" and "WebPage" differ only in case. Windows paths ignore case, so both
-                ' name the same folder.
+                embeddeditems.SaveToDisk("icon.png", Application.StartupPath & "\Webpage Files\icon.png")
+                embeddeditems.SaveToDisk("searchbutton.png", Application.StartupPath & "\Webpage Files\searchbutton.png")
                 embeddeditems.SaveToDisk("underlay.png", Application.StartupPath & "\Webpage Files\underlay.png")
                 embeddeditems.SaveToDisk("logo.png", Application.StartupPath & "\Webpage Files\logo.png")
                 embeddeditems.SaveToDisk("HMBG.jpg", Application.StartupPath & "\Webpage Files\wallpapers\HMBG.jpg")
