@@ -111,6 +111,42 @@ Partial Public Class customhomepage
         urllist.Show()
         urllist.checkurl()
     End Sub
+    ''' <summary>
+    ''' Puts the name and address into the first empty row of urllist and shows the row's tile and
+    ''' label, by the map that loadlinks uses (row 1 on tile 3, row 2 on tile 4, and so on). Filling
+    ''' the last empty row locks the add inputs, as loadsettings does for "all".
+    ''' </summary>
+    Private Sub btnadd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnadd.Click
+        Dim tiles() As Integer = {3, 4, 2, 5, 1, 6, 9, 10, 8, 11, 7, 12, 15, 16, 14, 17, 13, 18}
+        Dim first As Integer = 0
+        Dim empty As Integer = 0
+        For row As Integer = 18 To 1 Step -1
+            If urllist.Controls("txt" & row & "b").Text = "" Then
+                first = row
+                empty = empty + 1
+            End If
+        Next
+        If first = 0 Then
+            Exit Sub
+        End If
+        urllist.Controls("txt" & first & "b").Text = txtname.Text
+        urllist.Controls("txt" & first).Text = cbourl.Text
+        urllist.Controls("txt" & first & "b").Enabled = True
+        urllist.Controls("txt" & first).Enabled = True
+        urllist.Controls("pic" & first).Visible = True
+        pnlbg.Controls("pic" & tiles(first - 1)).Visible = True
+        pnlbg.Controls("lbl" & tiles(first - 1)).Visible = True
+        pnlbg.Controls("lbl" & tiles(first - 1)).Text = txtname.Text
+        If empty = 1 Then
+            txtall.Text = "all"
+            btnadd.Enabled = False
+            cbourl.Enabled = False
+            txtname.Enabled = False
+        End If
+    End Sub
+    Private Sub btnlist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlist.Click
+        urllist.Show()
+    End Sub
     Private Sub txtbgimage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
         checkimagelocation()
     End Sub

@@ -4,6 +4,24 @@ Partial Class urllist
     <System.Diagnostics.DebuggerNonUserCode()> _
     Public Sub New()
         InitializeComponent()
+        AddHandler txt1b.TextChanged, AddressOf txt1b_TextChanged
+        AddHandler txt2b.TextChanged, AddressOf txt2b_TextChanged
+        AddHandler txt3b.TextChanged, AddressOf txt3b_TextChanged
+        AddHandler txt4b.TextChanged, AddressOf txt4b_TextChanged
+        AddHandler txt5b.TextChanged, AddressOf txt5b_TextChanged
+        AddHandler txt6b.TextChanged, AddressOf txt6b_TextChanged
+        AddHandler txt7b.TextChanged, AddressOf txt7b_TextChanged
+        AddHandler txt8b.TextChanged, AddressOf txt8b_TextChanged
+        AddHandler txt9b.TextChanged, AddressOf txt9b_TextChanged
+        AddHandler txt10b.TextChanged, AddressOf txt10b_TextChanged
+        AddHandler txt11b.TextChanged, AddressOf txt11b_TextChanged
+        AddHandler txt12b.TextChanged, AddressOf txt12b_TextChanged
+        AddHandler txt13b.TextChanged, AddressOf txt13b_TextChanged
+        AddHandler txt14b.TextChanged, AddressOf txt14b_TextChanged
+        AddHandler txt15b.TextChanged, AddressOf txt15b_TextChanged
+        AddHandler txt16b.TextChanged, AddressOf txt16b_TextChanged
+        AddHandler txt17b.TextChanged, AddressOf txt17b_TextChanged
+        AddHandler txt18b.TextChanged, AddressOf txt18b_TextChanged
     End Sub
 
     'Form overrides dispose to clean up the component list.

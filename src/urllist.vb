@@ -75,7 +75,7 @@ Partial Public Class urllist
     ''' goes back to "not all". In the empty-name branch the address stays in txt3 but is disabled,
     ''' so checkurl skips it.
     ''' </summary>
-    Private Sub pic3_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub pic3_Click(sender As System.Object, e As System.EventArgs) Handles pic3.Click
         If (txt3b.Text = "") Then
             txt3b.Enabled = False
             txt3.Enabled = False
@@ -106,7 +106,7 @@ Partial Public Class urllist
     ''' Same steps as pic3_Click for row 2 and its own pic and lbl pair on customhomepage; keep the
     ''' three handlers in step when changing any one of them.
     ''' </summary>
-    Private Sub pic2_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub pic2_Click(sender As System.Object, e As System.EventArgs) Handles pic2.Click
         If (txt2b.Text = "") Then
             txt2b.Enabled = False
             txt2.Enabled = False
@@ -135,7 +135,7 @@ Partial Public Class urllist
     ''' <summary>
     ''' Same steps as pic3_Click for row 1 and its own pic and lbl pair on customhomepage.
     ''' </summary>
-    Private Sub pic1_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub pic1_Click(sender As System.Object, e As System.EventArgs) Handles pic1.Click
         If (txt1b.Text = "") Then
             txt1b.Enabled = False
             txt1.Enabled = False
@@ -159,6 +159,87 @@ Partial Public Class urllist
             customhomepage.cbourl.Enabled = True
             customhomepage.txtall.Text = "not all"
         End If
+    End Sub
+
+    ''' <summary>
+    ''' The steps of pic1_Click to pic3_Click for one row: empties and disables the row, hides its
+    ''' remove picture and its tile and label on customhomepage, and reopens the add inputs there.
+    ''' pic4_Click to pic18_Click call it with their own row.
+    ''' </summary>
+    Private Sub removerow(ByVal name As TextBox, ByVal address As TextBox, ByVal remove As PictureBox, ByVal tile As PictureBox, ByVal label As Label)
+        If (name.Text > "") Then
+            name.Text = ""
+            address.Text = ""
+        End If
+        name.Enabled = False
+        address.Enabled = False
+        remove.Visible = False
+        tile.Visible = False
+        label.Visible = False
+        customhomepage.btnadd.Enabled = True
+        customhomepage.txtname.Enabled = True
+        customhomepage.cbourl.Enabled = True
+        customhomepage.txtall.Text = "not all"
+    End Sub
+
+    Private Sub pic4_Click(sender As System.Object, e As System.EventArgs) Handles pic4.Click
+        removerow(txt4b, txt4, pic4, customhomepage.pic5, customhomepage.lbl5)
+    End Sub
+
+    Private Sub pic5_Click(sender As System.Object, e As System.EventArgs) Handles pic5.Click
+        removerow(txt5b, txt5, pic5, customhomepage.pic1, customhomepage.lbl1)
+    End Sub
+
+    Private Sub pic6_Click(sender As System.Object, e As System.EventArgs) Handles pic6.Click
+        removerow(txt6b, txt6, pic6, customhomepage.pic6, customhomepage.lbl6)
+    End Sub
+
+    Private Sub pic7_Click(sender As System.Object, e As System.EventArgs) Handles pic7.Click
+        removerow(txt7b, txt7, pic7, customhomepage.pic9, customhomepage.lbl9)
+    End Sub
+
+    Private Sub pic8_Click(sender As System.Object, e As System.EventArgs) Handles pic8.Click
+        removerow(txt8b, txt8, pic8, customhomepage.pic10, customhomepage.lbl10)
+    End Sub
+
+    Private Sub pic9_Click(sender As System.Object, e As System.EventArgs) Handles pic9.Click
+        removerow(txt9b, txt9, pic9, customhomepage.pic8, customhomepage.lbl8)
+    End Sub
+
+    Private Sub pic10_Click(sender As System.Object, e As System.EventArgs) Handles pic10.Click
+        removerow(txt10b, txt10, pic10, customhomepage.pic11, customhomepage.lbl11)
+    End Sub
+
+    Private Sub pic11_Click(sender As System.Object, e As System.EventArgs) Handles pic11.Click
+        removerow(txt11b, txt11, pic11, customhomepage.pic7, customhomepage.lbl7)
+    End Sub
+
+    Private Sub pic12_Click(sender As System.Object, e As System.EventArgs) Handles pic12.Click
+        removerow(txt12b, txt12, pic12, customhomepage.pic12, customhomepage.lbl12)
+    End Sub
+
+    Private Sub pic13_Click(sender As System.Object, e As System.EventArgs) Handles pic13.Click
+        removerow(txt13b, txt13, pic13, customhomepage.pic15, customhomepage.lbl15)
+    End Sub
+
+    Private Sub pic14_Click(sender As System.Object, e As System.EventArgs) Handles pic14.Click
+        removerow(txt14b, txt14, pic14, customhomepage.pic16, customhomepage.lbl16)
+    End Sub
+
+    Private Sub pic15_Click(sender As System.Object, e As System.EventArgs) Handles pic15.Click
+        removerow(txt15b, txt15, pic15, customhomepage.pic14, customhomepage.lbl14)
+    End Sub
+
+    Private Sub pic16_Click(sender As System.Object, e As System.EventArgs) Handles pic16.Click
+        removerow(txt16b, txt16, pic16, customhomepage.pic17, customhomepage.lbl17)
+    End Sub
+
+    Private Sub pic17_Click(sender As System.Object, e As System.EventArgs) Handles pic17.Click
+        removerow(txt17b, txt17, pic17, customhomepage.pic13, customhomepage.lbl13)
+    End Sub
+
+    Private Sub pic18_Click(sender As System.Object, e As System.EventArgs) Handles pic18.Click
+        removerow(txt18b, txt18, pic18, customhomepage.pic18, customhomepage.lbl18)
     End Sub
 
 
@@ -457,7 +538,7 @@ Partial Public Class urllist
     End Sub
 
 
-    Private Sub picclear_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub picclear_Click(sender As System.Object, e As System.EventArgs) Handles picclear.Click
         clearemall()
     End Sub
 
