@@ -320,6 +320,15 @@ Partial Public Class customhomepage
     End Sub
 
     ''' <summary>
+    ''' Closing the window keeps the user's work as btnclose does, and the close is cancelled so that
+    ''' the instance is hidden, not disposed.
+    ''' </summary>
+    Private Sub customhomepage_Closing(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles Me.Closing
+        e.Cancel = True
+        btnclose_Click(sender, e)
+    End Sub
+
+    ''' <summary>
     ''' The font list is built on click from the fonts installed at that moment, adding each family
     ''' name to the items.
     ''' </summary>

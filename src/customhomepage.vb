@@ -147,7 +147,7 @@ Partial Public Class customhomepage
     Private Sub btnlist_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnlist.Click
         urllist.Show()
     End Sub
-    Private Sub txtbgimage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtbgimage_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtbgimage.TextChanged
         checkimagelocation()
     End Sub
     Sub checkimagelocation()
@@ -463,7 +463,7 @@ Partial Public Class customhomepage
             txtbgcolor.Text = ""
         End If
     End Sub
-    Private Sub btnbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnbrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnbrowse.Click
         If getpic.ShowDialog = Windows.Forms.DialogResult.OK Then
             For Each path As String In getpic.FileNames
                 txtbgimage.Text = path
