@@ -56,7 +56,7 @@ Partial Public Class customhomepage
         If optbgimage.Checked = True Then
             btnbrowse.Enabled = True
             txtbgcolor.Text = ""
-            cbobgcolor.Enabled = True
+            cbobgcolor.Enabled = False
             txtbgcolor.Enabled = False
         ElseIf optbgcolor.Checked = True Then
             ' The combo must be enabled before checkforcolors runs. While it is disabled,
@@ -151,7 +151,7 @@ Partial Public Class customhomepage
         checkimagelocation()
     End Sub
     Sub checkimagelocation()
-        If txtbgimage.Text.Contains("http://") Then
+        If txtbgimage.Text.Contains("http://") Or txtbgimage.Text.Contains("https://") Then
             txtbackground.Enabled = True
             txtbackground.Text = txtbgimage.Text
             txtfileimage.Text = ""
@@ -182,7 +182,12 @@ Partial Public Class customhomepage
             txtbackground.Enabled = False
             txtfileimage.Enabled = True
             ' Image.FromFile keeps the file locked while the preview image is in use.
-            pnlbg.BackgroundImage = Image.FromFile(txtbgimage.Text)
+            Try
+                pnlbg.BackgroundImage = Image.FromFile(txtbgimage.Text)
+            Catch ex As Exception
+                ' An empty box, or a path typed only in part, names no picture, so the preview
+                ' keeps what it showed.
+            End Try
         End If
     End Sub
     Private Sub cbofontcolor_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbofontcolor.SelectedIndexChanged

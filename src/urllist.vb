@@ -726,7 +726,7 @@ Partial Public Class urllist
                 page.WriteLine(.txtbgcolor.Text & lbl7.Text & lbl8.Text)
             ElseIf .optbgimage.Checked = True Then
                 ' A web address is used as it is; a file on disk by its copy under Wallpapers.
-                If .txtbackground.Text.Contains("http://") Then
+                If .txtbackground.Text.Contains("http://") Or .txtbackground.Text.Contains("https://") Then
                     page.WriteLine(lbl5.Text & .txtbackground.Text & lbl6.Text)
                 Else
                     page.WriteLine(lbl5.Text & .txtfileimage.Text & lbl6.Text)

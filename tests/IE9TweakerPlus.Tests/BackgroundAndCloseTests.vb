@@ -30,6 +30,20 @@ Public Class BackgroundAndCloseTests
                         Home.txtbgimage.Text = Serve(New Byte() {}) & "missing.jpg"
                         Assert.Equal("http://images.example/wallpapers/appimage.png", Home.txtbgimage.Text)
                         Assert.Equal("http://images.example/wallpapers/appimage.png", Home.txtbackground.Text)
+
+                        Home.txtbgimage.Text = Serve(New Byte() {}).Replace("http://", "https://") & "sky.jpg"
+                        Assert.Equal("http://images.example/wallpapers/appimage.png", Home.txtbgimage.Text)
+                    End Sub)
+    End Sub
+
+    <Fact>
+    Sub ImageOptionAgainLocksTheColourAndTakesAnEmptyBox()
+        OnNewThread(Sub()
+                        Start()
+                        Home.optbgcolor.Checked = True
+                        Home.txtbgimage.Text = ""
+                        Home.optbgimage.Checked = True
+                        Assert.False(Home.cbobgcolor.Enabled)
                     End Sub)
     End Sub
 
