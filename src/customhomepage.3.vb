@@ -262,7 +262,7 @@ Partial Public Class customhomepage
     ''' </summary>
     Public Sub loaddefaults()
         txtname.Text = ""
-        cbourl.Text = "http:\\"
+        cbourl.Text = "http://"
         chknewindow.Checked = False
         chklogo.Checked = True
         optbgcolor.Checked = False
@@ -289,7 +289,9 @@ Partial Public Class customhomepage
         If chkie.Checked = True Then
             ' OpenSubKey is asked for write access. It returns Nothing if the Main key does not
             ' exist, so the key has to be present before GetValue is reached.
-            inter = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\Main", True).GetValue("Start Page")
+            Dim key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Internet Explorer\Main", True)
+            inter = key.GetValue("Start Page")
+            key.Close()
             If chkie.Checked = True Then
                 If inter Is Nothing Then
                     ' Both branches write the same path, so any existing start page is replaced
@@ -330,14 +332,16 @@ Partial Public Class customhomepage
 
     ''' <summary>
     ''' The font list is built on click from the fonts installed at that moment, adding each family
-    ''' name to the items.
+    ''' name that the items do not hold yet.
     ''' </summary>
     Private Sub cbofonts_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbofonts.Click
         Dim font As System.Drawing.FontFamily
         Dim fnt As New System.Drawing.Text.InstalledFontCollection
         Dim ffinfo() As System.Drawing.FontFamily = fnt.Families
         For Each font In ffinfo
-            cbofonts.Items.Add(font.Name)
+            If Not cbofonts.Items.Contains(font.Name) Then
+                cbofonts.Items.Add(font.Name)
+            End If
         Next
         ' Selects the entry in the font colour box that matches the text it currently shows.
         cbofontcolor.SelectedItem = cbofontcolor.Text

@@ -49,7 +49,10 @@ Public Class BackgroundAndCloseTests
 
     <Fact>
     Sub CloseAndClosingTheWindowSaveTheWork()
-        Dim main As RegistryKey = Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main")
+        ' Under Mono, closing one handle of a key leaves the others reading old values, so each
+        ' read and write opens the key anew, as the program does.
+        Dim main As String = "HKEY_CURRENT_USER\Software\Microsoft\Internet Explorer\Main"
+        Registry.CurrentUser.CreateSubKey("Software\Microsoft\Internet Explorer\Main").Close()
         OnNewThread(Sub()
                         Start()
                         Add("Mail", "http://mail.example")
@@ -60,14 +63,14 @@ Public Class BackgroundAndCloseTests
                         Dim links As New List(Of String) From {"Mail", "http://mail.example"}
                         links.AddRange(Linq.Enumerable.Repeat("", 34))
                         For Each closing As Action In {Sub() Home.btnclose.PerformClick(), Sub() Home.Close()}
-                            main.SetValue("Start Page", "about:blank")
+                            Registry.SetValue(main, "Start Page", "about:blank")
                             File.Delete(InProgram("\Settings.txt"))
                             File.Delete(InProgram("\Webpage Files\Links.txt"))
                             Home.Show()
                             closing()
                             Assert.Equal(settings, File.ReadAllLines(InProgram("\Settings.txt")))
                             Assert.Equal(links, File.ReadAllLines(InProgram("\Webpage Files\Links.txt")))
-                            Assert.Equal(InProgram("\Webpage Files\Homepage.htm"), main.GetValue("Start Page"))
+                            Assert.Equal(InProgram("\Webpage Files\Homepage.htm"), Registry.GetValue(main, "Start Page", Nothing))
                             Assert.False(Home.Visible Or Home.IsDisposed)
                         Next
                     End Sub)
