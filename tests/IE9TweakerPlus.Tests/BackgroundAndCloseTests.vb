@@ -27,11 +27,12 @@ Public Class BackgroundAndCloseTests
     Sub FailedDownloadGivesTheFallbackAddress()
         OnNewThread(Sub()
                         Start()
-                        Home.txtbgimage.Text = Serve(New Byte() {}) & "missing.jpg"
+                        Dim address As String = Serve(New Byte() {})
+                        Home.txtbgimage.Text = address & "missing.jpg"
                         Assert.Equal("http://images.example/wallpapers/appimage.png", Home.txtbgimage.Text)
                         Assert.Equal("http://images.example/wallpapers/appimage.png", Home.txtbackground.Text)
 
-                        Home.txtbgimage.Text = Serve(New Byte() {}).Replace("http://", "https://") & "sky.jpg"
+                        Home.txtbgimage.Text = address.Replace("http://", "https://") & "sky.jpg"
                         Assert.Equal("http://images.example/wallpapers/appimage.png", Home.txtbgimage.Text)
                     End Sub)
     End Sub
