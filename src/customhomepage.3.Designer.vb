@@ -1,4 +1,0 @@
-Partial Class customhomepage
-    Inherits System.Windows.Forms.Form
-
-End Class
